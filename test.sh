@@ -11,4 +11,17 @@ if [ $missing = 1 ]; then
 fi
 export MONO_IOMAP=all
 dotnet build HEM.slnx
-xvfb-run -a dotnet test HEM.slnx --no-build
+
+# The HEM8400 controller stand-ins that 002_HEM8400's tests talk to: serial at /tmp/hem8400, USB
+# at /tmp/hem8400-usb. ptyserial.so lets Mono open the pty as a serial port.
+pids=
+trap 'kill $pids 2>/dev/null' EXIT
+for link in /tmp/hem8400 /tmp/hem8400-usb; do
+    args=(--picture /tmp/hem8400-picture.bin)
+    [ $link = /tmp/hem8400-usb ] && args=(--usb)
+    stubs/start-controller.sh $link "${args[@]}" > $link.log 2>&1 &
+    pids="$pids $!"
+    for _ in $(seq 300); do grep -q "stand-in on" $link.log && break; sleep 0.1; done
+    cat $link.log
+done
+LD_PRELOAD=$PWD/stubs/ptyserial.so xvfb-run -a dotnet test HEM.slnx --no-build

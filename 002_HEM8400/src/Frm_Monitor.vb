@@ -270,4 +270,26 @@ Partial Public Class Frm_Monitor
     Common.ComCmd.RemoteControl = 2
   End Sub
 
+  Private Sub Frm_Monitor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Linguister()
+    Frm_GenStatus_Resize(Me, e)
+  End Sub
+
+  ''' <summary>
+  ''' Sends the remote button waiting in Common.ComCmd.RemoteControl to the controller as a function-5
+  ''' coil write, then clears it. A tick that comes while the link is busy leaves it for the next one.
+  ''' </summary>
+  Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    If Common.ComCmd.RemoteControl = 0 Or Common.Com_Hold Then Return
+    Select Case Common.ComCmd.RemoteControl
+      Case 1
+        ReadWriteData(Common.ModAddr, 5, Fun_05.遥控开机按键, &HFF00)
+      Case 2
+        ReadWriteData(Common.ModAddr, 5, Fun_05.遥控停机按键, &HFF00)
+      Case 4
+        ReadWriteData(Common.ModAddr, 5, Fun_05.遥控清零按键, &HFF00)
+    End Select
+    Common.ComCmd.RemoteControl = 0
+  End Sub
+
 End Class
