@@ -10,6 +10,9 @@ if [ $missing = 1 ]; then
     DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete libgdiplus xvfb socat gcc
 fi
 export MONO_IOMAP=all
+# No MSBuild node outlives a command: a reused node would start the test hosts without this
+# command's DISPLAY and LD_PRELOAD.
+export MSBUILDDISABLENODEREUSE=1
 dotnet build HEM.slnx
 
 # The HEM8400 controller stand-ins that 002_HEM8400's tests talk to: serial at /tmp/hem8400, USB
