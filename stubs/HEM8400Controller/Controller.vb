@@ -5,7 +5,8 @@
 ''' functions 9 and 10 on the 16,320-byte LCD boot picture.
 ''' Arguments: --device PATH (its end of the link), --usb (answer any address, as the USB link's
 ''' sequence code stands there), --memory FILE (lines "address value" in hex to start from),
-''' --picture FILE (where the picture it holds is written after every picture frame).
+''' --picture FILE (where the picture it holds is written after each function-9 step: erase, erase
+''' flag, check).
 ''' </summary>
 Module Controller
     Const ModuleAddress As Byte = 1
@@ -140,16 +141,16 @@ Module Controller
                 Memory(Start) = Count
                 Return Frame
             Case 9, 10
-                Dim Address As Long = CLng(Frame(2)) << 24 Or CLng(Frame(3)) << 16 Or CLng(Frame(4)) << 8 Or Frame(5)
                 If Frame(1) = 9 Then
                     ' The length field carries the step: 0 erase, 1 erase flag, 2 check.
                     If Frame(6) = 0 AndAlso Frame(7) = 0 Then Array.Clear(Picture, 0, Picture.Length)
+                    If PicturePath <> "" Then IO.File.WriteAllBytes(PicturePath, Picture)
                 Else
+                    Dim Offset As Long = (CLng(Frame(2)) << 24 Or CLng(Frame(3)) << 16 Or CLng(Frame(4)) << 8 Or Frame(5)) - PictureBase
                     For i = 0 To Frame(6) - 1
-                        If Address - PictureBase + i >= 0 AndAlso Address - PictureBase + i < Picture.Length Then Picture(Address - PictureBase + i) = Frame(7 + i)
+                        If Offset + i >= 0 AndAlso Offset + i < Picture.Length Then Picture(Offset + i) = Frame(7 + i)
                     Next
                 End If
-                If PicturePath <> "" Then IO.File.WriteAllBytes(PicturePath, Picture)
                 Dim Reply(9) As Byte
                 Array.Copy(Frame, Reply, 6)
                 Reply(7) = If(Frame(1) = 9, Frame(7), Frame(6))
