@@ -16,10 +16,11 @@ Public Class Frm_EditPic
     ''' values, later edits to PointArr never change a stored snapshot.
     ''' </summary>
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
-        ' The 544×960 box is 272×480 cells of 2 pixels each, so x stays within 0..271 and y within
-        ' 0..479 while the pointer is inside it.
+        ' The 544×960 box is 272×480 cells of 2 pixels each. A larger font scales the box past
+        ' that, and a press on the part past the cells paints nothing.
         Dim x As Integer = e.X \ CellSize
         Dim y As Integer = e.Y \ CellSize
+        If x > 271 Or y > 479 Then Return
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
             SBColor = Color.Black
@@ -28,8 +29,8 @@ Public Class Frm_EditPic
             If PointArr(x, y) = False Then
                 ' -1 means the live picture is not in the history; a new edit drops the undo
                 ' position back to that state.
-                CurrIndex = -1
                 AddRecord()
+                CurrIndex = -1
                 Button8.Enabled = True
                 Button9.Enabled = False
 
@@ -37,8 +38,8 @@ Public Class Frm_EditPic
         ElseIf e.Button = Windows.Forms.MouseButtons.Right Then
             SBColor = PictureBox1.BackColor
             If PointArr(x, y) = True Then
-                CurrIndex = -1
                 AddRecord()
+                CurrIndex = -1
                 Button8.Enabled = True
                 Button9.Enabled = False
             End If
@@ -71,8 +72,6 @@ Public Class Frm_EditPic
         ' X = -1 gives -1 \ 2 = 0 and would paint cell 0.
         If X < 0 Or y < 0 Then Return
 
-        Dim G As Graphics = Graphics.FromImage(BMP)
-        Dim SBrush As SolidBrush
         Dim m As Integer = X \ CellSize
         Dim n As Integer = y \ CellSize
         ' MouseMove keeps firing while the button is held and the pointer leaves the box, so
@@ -80,8 +79,9 @@ Public Class Frm_EditPic
         If m > 271 Or n > 479 Then
             Exit Sub
         Else
-            SBrush = New SolidBrush(SBColor)
-            G.FillRectangle(SBrush, CellSize * m, CellSize * n, CellSize, CellSize)
+            Using G As Graphics = Graphics.FromImage(BMP), SBrush As New SolidBrush(SBColor)
+                G.FillRectangle(SBrush, CellSize * m, CellSize * n, CellSize, CellSize)
+            End Using
             PictureBox1.Image = BMP
         End If
         ' Only black marks a cell as set; any other brush color, including the back color, clears
@@ -97,19 +97,20 @@ Public Class Frm_EditPic
     ''' drawing depends on MouseDown choosing the color again.
     ''' </summary>
     Private Sub DrawPic()
-        Dim G As Graphics = Graphics.FromImage(BMP)
-        For i = 0 To 271
-            For j = 0 To 479
-                If PointArr(i, j) = True Then
-                    SBColor = Color.Black
-                Else
-                    SBColor = PictureBox1.BackColor
-                End If
-                Dim SBrush As New SolidBrush(SBColor)
-                G.FillRectangle(SBrush, CellSize * i, CellSize * j, CellSize, CellSize)
-            Next
+        Using G As Graphics = Graphics.FromImage(BMP), SBrush As New SolidBrush(SBColor)
+            For i = 0 To 271
+                For j = 0 To 479
+                    If PointArr(i, j) = True Then
+                        SBColor = Color.Black
+                    Else
+                        SBColor = PictureBox1.BackColor
+                    End If
+                    SBrush.Color = SBColor
+                    G.FillRectangle(SBrush, CellSize * i, CellSize * j, CellSize, CellSize)
+                Next
 
-        Next
+            Next
+        End Using
 
         PictureBox1.Image = BMP
     End Sub
@@ -183,8 +184,8 @@ Public Class Frm_EditPic
         right
     End Enum
     Private Sub MovePic(ByVal direc As Direction)
-        CurrIndex = -1
         AddRecord()
+        CurrIndex = -1
         Button8.Enabled = True
         Button9.Enabled = False
         ' Shifting up reads row j before row j-1 is overwritten; the top row is lost and the
@@ -258,9 +259,14 @@ Public Class Frm_EditPic
     End Sub
     ''' <summary>
     ''' Index 0 holds the newest snapshot; once 50 are held, the oldest at the end is dropped.
+    ''' The snapshots in front of the undo position were undone and are dropped; the picture shown
+    ''' is then the newest snapshot and is not stored twice.
     ''' </summary>
     Private Sub AddRecord()
-
+        If CurrIndex > 0 Then
+            TempArrList.RemoveRange(0, CurrIndex)
+            CurrIndex = 0
+        End If
         If CurrIndex = 0 Then Exit Sub
         If TempArrList.Count < 50 Then
             TempArrList.Insert(0, PointArr.Clone)
@@ -286,6 +292,11 @@ Public Class Frm_EditPic
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' Undo moves one snapshot further back and is disabled once the oldest one is reached.
+        ' The first undo stores the live picture first, so that redo can bring it back.
+        If CurrIndex = -1 Then
+            AddRecord()
+            CurrIndex = 0
+        End If
         CurrIndex += 1
         CopyArr(TempArrList(CurrIndex), PointArr)
         DrawPic()
@@ -298,7 +309,7 @@ Public Class Frm_EditPic
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' Redo moves toward index 0 and stops there.
+        ' Redo moves toward index 0, the picture before the first undo, and stops there.
         CurrIndex -= 1
         CopyArr(TempArrList(CurrIndex), PointArr)
         DrawPic()
@@ -341,7 +352,7 @@ Public Class Frm_EditPic
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim dic As New SaveFileDialog
-        dic.Filter = "bmp files (*.bmp)|"
+        dic.Filter = "bmp files (*.bmp)|*.bmp"
 
         dic.RestoreDirectory = True
         Dim oldBMP As New Bitmap(PointArr.GetLength(0), PointArr.GetLength(1))
@@ -355,8 +366,10 @@ Public Class Frm_EditPic
             Next
         Next
         If dic.ShowDialog = Windows.Forms.DialogResult.OK Then
-            oldBMP.Save(dic.FileName & ".bmp", Imaging.ImageFormat.Bmp)
+            oldBMP.Save(dic.FileName, Imaging.ImageFormat.Bmp)
         End If
+        oldBMP.Dispose()
+        dic.Dispose()
 
     End Sub
     Public Sub Linguister()

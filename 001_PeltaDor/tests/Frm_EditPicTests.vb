@@ -126,26 +126,40 @@ Public Class Frm_EditPicTests
         Form.Button8.PerformClick() ' back to before the third edit
         Assert.False(Shown(20, 0))
         Assert.True(Shown(10, 0))
+        Assert.True(Form.Button9.Enabled)
+        Form.Button9.PerformClick() ' redo brings the third edit back
+        Assert.True(Shown(20, 0))
         Assert.False(Form.Button9.Enabled)
         Form.Button8.PerformClick()
+        Form.Button8.PerformClick()
         Assert.False(Shown(10, 0))
-        Assert.True(Form.Button9.Enabled)
+        Assert.True(Shown(0, 0))
         Form.Button8.PerformClick() ' the oldest snapshot: blank
         Assert.False(Shown(0, 0))
         Assert.False(Form.Button8.Enabled)
-
         Form.Button9.PerformClick()
         Assert.True(Shown(0, 0))
-        Assert.False(Shown(10, 0))
         Assert.True(Form.Button8.Enabled)
+
+        ' A new edit drops the undone pictures: undo and redo step only through what is left.
+        Drag(MouseButtons.Left, 30, 30, 0)
+        Assert.False(Form.Button9.Enabled)
+        Form.Button8.PerformClick()
+        Assert.False(Shown(30, 0))
+        Assert.True(Shown(0, 0))
+        Form.Button8.PerformClick()
+        Assert.False(Shown(0, 0))
+        Assert.False(Form.Button8.Enabled)
         Form.Button9.PerformClick()
-        Assert.True(Shown(10, 0))
+        Form.Button9.PerformClick()
+        Assert.True(Shown(30, 0))
+        Assert.False(Shown(10, 0))
         Assert.False(Form.Button9.Enabled)
 
         ' Pressing on a cell that is already black takes no snapshot.
-        Drag(MouseButtons.Left, 10, 10, 0)
+        Drag(MouseButtons.Left, 30, 30, 0)
         Form.Button8.PerformClick()
-        Assert.False(Shown(10, 0))
+        Assert.False(Shown(30, 0))
     End Sub
 
     <Fact>
@@ -159,10 +173,11 @@ Public Class Frm_EditPicTests
             Form.Button8.PerformClick()
             undos += 1
         Loop
-        Assert.Equal(50, undos)
-        ' The oldest kept snapshot was taken before the sixth edit.
-        Assert.True(Shown(4, 0))
-        Assert.False(Shown(5, 0))
+        ' The first undo stores the picture it leaves, so the oldest kept snapshot was taken before
+        ' the seventh edit.
+        Assert.Equal(49, undos)
+        Assert.True(Shown(5, 0))
+        Assert.False(Shown(6, 0))
     End Sub
 
     <Fact>
@@ -174,6 +189,8 @@ Public Class Frm_EditPicTests
         Mouse("MouseMove", MouseButtons.Left, 600, 20)
         Mouse("MouseMove", MouseButtons.Left, 20, 1000)
         Mouse("MouseUp", MouseButtons.Left, 20, 1000)
+        ' Mono's font scales the box past the 544 × 960 cells: a press on its far corner.
+        Mouse("MouseDown", MouseButtons.Left, Form.PictureBox1.Width - 1, Form.PictureBox1.Height - 1)
         Assert.False(Shown(0, 10))
         Assert.False(Shown(10, 0))
         Form.Button2.PerformClick()

@@ -661,12 +661,13 @@ ReTurn_Err:
         ContrPassword = InData(0)
         ' When the stored password differs, the InPW dialog's OK result alone decides 密码正确.
         If ContrPassword <> SoftPassword Then
-            Dim inPwdlog As InPW = New InPW
-            If inPwdlog.ShowDialog() = DialogResult.OK Then
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using inPwdlog As InPW = New InPW
+                If inPwdlog.ShowDialog() = DialogResult.OK Then
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         Else
             Return ReadPWResult.密码正确
         End If
@@ -875,25 +876,25 @@ ReTurn_Err:
         AlarmStr.ShutDown1_TW = ParaSet_HEM8400.ShutDown1_TW
         AlarmStr.ShutDown1_E = ParaSet_HEM8400.ShutDown1_E
 
-        AlarmStr.ShutDown2_C = ParaSet_HEM8400.ShutDown2_C
-        AlarmStr.ShutDown2_TW = ParaSet_HEM8400.ShutDown2_TW
-        AlarmStr.ShutDown2_E = ParaSet_HEM8400.ShutDown2_E
+        AlarmStr.ShutDown2_C = ParaSet_HEM8400.ShutDown2_C.Clone
+        AlarmStr.ShutDown2_TW = ParaSet_HEM8400.ShutDown2_TW.Clone
+        AlarmStr.ShutDown2_E = ParaSet_HEM8400.ShutDown2_E.Clone
 
-        AlarmStr.ShutDown3_C = ParaSet_HEM8400.ShutDown3_C
-        AlarmStr.ShutDown3_TW = ParaSet_HEM8400.ShutDown3_TW
-        AlarmStr.ShutDown3_E = ParaSet_HEM8400.ShutDown3_E
+        AlarmStr.ShutDown3_C = ParaSet_HEM8400.ShutDown3_C.Clone
+        AlarmStr.ShutDown3_TW = ParaSet_HEM8400.ShutDown3_TW.Clone
+        AlarmStr.ShutDown3_E = ParaSet_HEM8400.ShutDown3_E.Clone
 
         AlarmStr.Alarm1_C = ParaSet_HEM8400.Alarm1_C
         AlarmStr.Alarm1_TW = ParaSet_HEM8400.Alarm1_TW
         AlarmStr.Alarm1_E = ParaSet_HEM8400.Alarm1_E
 
-        AlarmStr.Alarm2_C = ParaSet_HEM8400.Alarm2_C
-        AlarmStr.Alarm2_TW = ParaSet_HEM8400.Alarm2_TW
-        AlarmStr.Alarm2_E = ParaSet_HEM8400.Alarm2_E
+        AlarmStr.Alarm2_C = ParaSet_HEM8400.Alarm2_C.Clone
+        AlarmStr.Alarm2_TW = ParaSet_HEM8400.Alarm2_TW.Clone
+        AlarmStr.Alarm2_E = ParaSet_HEM8400.Alarm2_E.Clone
 
-        AlarmStr.Alarm3_C = ParaSet_HEM8400.Alarm3_C
-        AlarmStr.Alarm3_TW = ParaSet_HEM8400.Alarm3_TW
-        AlarmStr.Alarm3_E = ParaSet_HEM8400.Alarm3_E
+        AlarmStr.Alarm3_C = ParaSet_HEM8400.Alarm3_C.Clone
+        AlarmStr.Alarm3_TW = ParaSet_HEM8400.Alarm3_TW.Clone
+        AlarmStr.Alarm3_E = ParaSet_HEM8400.Alarm3_E.Clone
 
         AlarmStr.Alarm1_5_C = ParaSet_HEM8400.Alarm1_5_C
         AlarmStr.Alarm1_5_TW = ParaSet_HEM8400.Alarm1_5_TW
