@@ -263,11 +263,8 @@ Public Class Frm_EditPic
     ''' is then the newest snapshot and is not stored twice.
     ''' </summary>
     Private Sub AddRecord()
-        If CurrIndex > 0 Then
-            TempArrList.RemoveRange(0, CurrIndex)
-            CurrIndex = 0
-        End If
-        If CurrIndex = 0 Then Exit Sub
+        If CurrIndex > 0 Then TempArrList.RemoveRange(0, CurrIndex)
+        If CurrIndex >= 0 Then Exit Sub
         If TempArrList.Count < 50 Then
             TempArrList.Insert(0, PointArr.Clone)
         Else
