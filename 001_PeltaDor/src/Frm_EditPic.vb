@@ -127,7 +127,7 @@ Public Class Frm_EditPic
         Next
         PictureBox1.Image = BMP
     End Sub
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_EditPic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
         If PicDefine.selectPic IsNot Nothing Then
             For i = 0 To PointArr.GetLength(0) - 1
@@ -179,7 +179,7 @@ Public Class Frm_EditPic
     End Sub
     Private Enum Direction
         top
-        button
+        bottom
         left
         right
     End Enum
@@ -200,7 +200,7 @@ Public Class Frm_EditPic
                 PointArr(i, 479) = False
             Next
             DrawPic()
-        ElseIf direc = Direction.button Then
+        ElseIf direc = Direction.bottom Then
             For i = 0 To 271
                 For j = 1 To 479
                     ' This walks from the bottom up; the first pass copies row 478 into 479, so no
@@ -276,7 +276,7 @@ Public Class Frm_EditPic
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        MovePic(Direction.button)
+        MovePic(Direction.bottom)
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
