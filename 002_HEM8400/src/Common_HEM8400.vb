@@ -20,13 +20,13 @@ Module Common_HEM8400
     Public Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As UInt16, ByVal DataLeng As UInt16, _
                                   Optional ByVal ByteNum As UInt16 = 0) As Boolean
         debugPrint("#############")
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "功能码" & FunNum & _
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "功能码" & FunNum & _
                    "起始地址" & vbTab & StartAddr & "长度" & DataLeng & "ByteNum" & ByteNum)
         Const ReTime As Short = 3 '统一重试次数
         ' The retry budget Re_read is set once per call, so failed attempts in all chunks together
         ' count against the same three tries.
         Dim Com_Data() As Byte, i, LenPerTime, DataOffet, p, DataLengTmp As UInt16, ReadVerify_Ok As Boolean
-        Dim ByteNumIn As Byte, Re_read As Short, DataStartIn As Byte
+        Dim Re_read As Short, DataStartIn As Byte
         DataOffet = 0
         i = 0
         Re_read = ReTime
@@ -127,7 +127,7 @@ Module Common_HEM8400
                 Com_Data(6) = CRCL
                 Com_Data(7) = CRCH
 
-                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData" & _
+                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData" & _
                            IIf(USB_Com, "USB", "COM") & "发送数据" & vbTab & ByteArray2HexString(Com_Data))
                 ' A failed USB write is retried once after 5 ms. A second failure ends the call
                 ' with False.
@@ -180,7 +180,7 @@ Module Common_HEM8400
 
                 End If
 
-                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(Com_Data))
+                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(Com_Data))
 
                 '重新计算CRC校验码
                 CRCH = 255
@@ -248,29 +248,25 @@ ReTurn_Err:
     Public Function ReadWritePic(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As ULong, ByVal DataLeng As Int32, _
                                   Optional ByVal ByteNum As String = "0", Optional ByVal startProgressBar As Integer = -1, Optional ByVal endProgressBar As Integer = -1) As Boolean
         debugPrint("#######开机界面操作")
-        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic功能码" & FunNum & _
+        debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWritePic功能码" & FunNum & _
                   "起始地址" & vbTab & StartAddr & "长度" & DataLeng & "内容" & ByteNum)
 
-        Dim Com_Data() As Byte, Reallen, i, LenPerTime, p, PerLen As UInt16, ReadVerify_Ok As Boolean
-        Dim ByteNumIn, Re_read, DataStartIn As Byte
-        Dim DataOffet As ULong, DataLengTmp As Int32
+        Dim Com_Data() As Byte, Reallen, LenPerTime, p, PerLen As UInt16, ReadVerify_Ok As Boolean
+        Const ReTime As Byte = 3
+        Dim Re_read As Byte, DataOffet As ULong
         ReDim Com_Data(0)
-        i = 0
-        ByteNumIn = 3
-        DataStartIn = 4
-        Re_read = 3
+        Re_read = ReTime
         DataOffet = 0
         ReadVerify_Ok = False
-        DataLengTmp = DataLeng
         On Error GoTo ReTurn_Err
 
         Com_Hold = True
         ' Example: 1000 bytes go as 20 frames of 48 bytes plus one frame of 40.
         LenPerTime = 48
-        Dim startProgressBarTmp As Short
+        Dim ChunkCount As Short
         ' Number of chunks, used as the progress divisor. For example, 100 bytes give
         ' Ceiling(100/48) = 3.
-        If startProgressBar <> -1 Then startProgressBarTmp = IIf(DataLeng <= LenPerTime, 1, Math.Ceiling(DataLeng / LenPerTime))
+        If startProgressBar <> -1 Then ChunkCount = IIf(DataLeng <= LenPerTime, 1, Math.Ceiling(DataLeng / LenPerTime))
         Do
             If USB_Com Then
                 If YzCode = 255 Then YzCode = 0
@@ -335,7 +331,7 @@ ReTurn_Err:
                     Com_Data(8 + Reallen) = CRCH
                 End If
 
-                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic发送数据" & vbTab & ByteArray2HexString(Com_Data))
+                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWritePic发送数据" & vbTab & ByteArray2HexString(Com_Data))
                 If USB_Com Then
                     If WriteReport(Com_Data) = 0 Then
                         GoTo ReTurn_Err
@@ -382,7 +378,7 @@ ReTurn_Err:
                 End If
 
 
-                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(Com_Data))
+                debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(Com_Data))
                 '重新计算CRC校验码
                 CRCH = 255
                 CRCL = 255
@@ -399,7 +395,7 @@ ReTurn_Err:
                 If FunNum = 10 AndAlso Com_Data(0) = 0 And Com_Data(1) = 0 And Com_Data(2) = 0 And Com_Data(3) = 0 And _
                     Com_Data(4) = 0 And Com_Data(5) = 0 And Com_Data(6) = 0 And Com_Data(7) = 0 And _
                     Com_Data(8) = 0 And Com_Data(9) = 0 Then
-                    debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData 10功能码收到数据校验不通过")
+                    debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff") & "ReadWriteData 10功能码收到数据校验不通过")
                     ReadVerify_Ok = False
                 End If
                 If ReadVerify_Ok Then Exit Do
@@ -411,13 +407,13 @@ ReTurn_Err:
 
             ' After chunk k of n, the bar shows start + Floor(k*(end-start)/n). DataOffet\48+1 is
             ' k.
-            If startProgressBar <> -1 Then Common.ProgressBar.Value = startProgressBar + Math.Floor(((DataOffet \ LenPerTime + 1) * (endProgressBar - startProgressBar)) / startProgressBarTmp)
+            If startProgressBar <> -1 Then Common.ProgressBar.Value = startProgressBar + Math.Floor(((DataOffet \ LenPerTime + 1) * (endProgressBar - startProgressBar)) / ChunkCount)
 
             If DataLeng > LenPerTime Then
                 DataOffet += LenPerTime
                 DataLeng -= LenPerTime
                 ' Here the retry budget is restored to three for every chunk.
-                Re_read = ByteNumIn
+                Re_read = ReTime
             Else
                 Exit Do
             End If
@@ -426,9 +422,7 @@ ReTurn_Err:
 
         If ReadVerify_Ok = False Then
             ComData_Err = True
-            ComData_Err = True
         Else
-            ComData_Err = False
             ComData_Err = False
         End If
 
@@ -548,7 +542,7 @@ ReTurn_Err:
     ''' </summary>
     Public Function ReadEventlog() As Boolean
         Dim bytType As Byte
-        Dim strItem As String, ipos As Int16, idx As Int16
+        Dim strItem As String, idx As Int16
         Try
 
             ' The three 16-entry shutdown tables fill slots 0-15, 16-31 and 32-47, which the low
@@ -587,7 +581,7 @@ ReTurn_Err:
                 Return False
             End If
             Common.ProgressBar.Value = 85
-            For idx = (0) To previous * 6 - 1 Step 6
+            For idx = 0 To previous * 6 - 1 Step 6
                 ' The high byte is the event type, and the low byte indexes that type's text
                 ' table.
                 bytType = InData(idx) >> 8
@@ -753,7 +747,7 @@ ReTurn_Err:
                     If j = 0 Then
                         tmpstr = tmpstr & "2020"
                     Else
-                        tmpstr = tmpstr & Right("00" & Hex((Val("&HFA00") + j - 1)), 4)
+                        tmpstr = tmpstr & Right("00" & Hex(&HFA00 + j - 1), 4)
                     End If
                 Else
                     tmpstr = tmpstr & Right("00" & Hex(Asc(tmpstr1)), 2)
@@ -1014,13 +1008,13 @@ ReTurn_Err:
                 ' Above 512 KB (524288 bytes), a timestamped copy is kept and the file is
                 ' truncated before appending.
                 If FileLen(errorPath) > 512 * 1024 Then
-                    FileCopy(errorPath, errorPath & Format(Now, "yyyyMMddHHmmss").ToString & ".txt") '日志超过512K拷贝下，重新记录
+                    FileCopy(errorPath, errorPath & Format(Now, "yyyyMMddHHmmss") & ".txt") '日志超过512K拷贝下，重新记录
                     File.Create(errorPath).Dispose()
                 End If
                 File.AppendAllText(errorPath, msg & vbCrLf)
                 If File.Exists(logPath) Then
                     If FileLen(logPath) > 512 * 1024 Then
-                        FileCopy(logPath, logPath & Format(Now, "yyyyMMddHHmmss").ToString & ".txt") '日志超过512K拷贝下，重新记录
+                        FileCopy(logPath, logPath & Format(Now, "yyyyMMddHHmmss") & ".txt") '日志超过512K拷贝下，重新记录
                         File.Create(logPath).Dispose()
                     End If
                     File.AppendAllText(logPath, msg & vbCrLf)
@@ -1035,7 +1029,7 @@ ReTurn_Err:
                 ' also lands here when debugException is off.
                 If File.Exists(logPath) Then
                     If FileLen(logPath) > 512 * 1024 Then
-                        FileCopy(logPath, logPath & Format(Now, "yyyyMMddHHmmss").ToString & ".txt") '日志超过512K拷贝下，重新记录
+                        FileCopy(logPath, logPath & Format(Now, "yyyyMMddHHmmss") & ".txt") '日志超过512K拷贝下，重新记录
                         File.Create(logPath).Dispose()
                     End If
                     File.AppendAllText(logPath, msg & vbCrLf)
