@@ -27,7 +27,7 @@ Module Define_HEM8400
     Public Function StrAll() As String
         ' The label string is picked again on every call from BitByteN(RealTimeData(0), 15), so it
         ' follows the latest live data and callers should not cache the result.
-        If BitByteN(HEM8400.Define_HEM8400.RealTimeData(0), 15) =True Then
+        If BitByteN(RealTimeData(0), 15) =True Then
             Return StrAll_S02
         Else
             Return StrAll_Normal
