@@ -749,7 +749,7 @@ Partial Class Frm_Monitor
         Me.ClientSize = New System.Drawing.Size(1051, 793)
         Me.Name = "Frm_Monitor"
         Me.Text = "Frm_Monitor"
-        AddHandler Me.Resize, AddressOf Me.Frm_GenStatus_Resize
+        AddHandler Me.Resize, AddressOf Me.Frm_Monitor_Resize
         Me.ResumeLayout(False)
 
     End Sub

@@ -231,7 +231,7 @@ Partial Public Class Frm_Monitor
     ''' Keeps Panel1 horizontally centred in the form. This method has no Handles clause, so it only
     ''' runs if it is attached to the Resize event somewhere else.
     ''' </summary>
-    Private Sub Frm_GenStatus_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Monitor_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
         If Me.Width > Panel1.Width Then
             ' Me.Width is the outer width including the border, so the panel is centred against
             ' that width rather than the client area. The "/" gives a Double that is rounded on
@@ -272,7 +272,7 @@ Partial Public Class Frm_Monitor
 
   Private Sub Frm_Monitor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Linguister()
-    Frm_GenStatus_Resize(Me, e)
+    Frm_Monitor_Resize(Me, e)
   End Sub
 
   ''' <summary>
