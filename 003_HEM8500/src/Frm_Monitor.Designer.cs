@@ -1,9 +1,6 @@
-using Microsoft.VisualBasic.CompilerServices;
-using System.CodeDom.Compiler;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Drawing;
-using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 
 namespace HEM8500
