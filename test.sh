@@ -15,7 +15,7 @@ export MONO_IOMAP=all
 export MSBUILDDISABLENODEREUSE=1
 dotnet build HEM.slnx
 
-# The HEM8400 controller stand-ins that 002_HEM8400's tests talk to: serial at /tmp/hem8400, USB
+# The HEM8400 controller stand-ins that HEM8400's tests talk to: serial at /tmp/hem8400, USB
 # at /tmp/hem8400-usb. ptyserial.so lets Mono open the pty as a serial port.
 pids=
 trap 'kill $pids 2>/dev/null' EXIT

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' STAND-IN for the HEM8400 engine controller, a device that is not here. It serves the
-''' Modbus-style frames of 002_HEM8400 over one end of a pty pair, on its own memory:
+''' Modbus-style frames of HEM8400 over one end of a pty pair, on its own memory:
 ''' functions 1, 3, 4, 5 and 6 on 65,536 registers and coils, the event log at &amp;H6000, and
 ''' functions 9 and 10 on the 16,320-byte LCD boot picture.
 ''' Arguments: --device PATH (its end of the link), --usb (answer any address, as the USB link's

@@ -16,7 +16,7 @@ Partial Class Frm_Monitor
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' The layout of the HEM8500 monitor window (003_HEM8500), for the controls this window declares.
+    ''' The layout of the HEM8500 monitor window (HEM8500), for the controls this window declares.
     ''' Controls that sit there in a panel this window does not have are placed in the nearest one it
     ''' has, at the same spot.
     ''' </summary>
